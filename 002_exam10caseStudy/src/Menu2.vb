@@ -163,8 +163,8 @@ Public Class Menu2
                 Input(1, mFileName)
                 txtDesc.Text = mDesc
                 txtUnitPrice.Text = Format(mPrice, "N")
-                If My.Computer.FileSystem.FileExists("c:\vb_project\PIC\" & mFileName) Then
-                    Picture.Image = Image.FromFile("c:\vb_project\PIC\" & mFileName)
+                If My.Computer.FileSystem.FileExists("c:/vb_project/PIC/" & mFileName) Then
+                    Picture.Image = Image.FromFile("c:/vb_project/PIC/" & mFileName)
                 End If
                 txtAmount.Enabled = True
                 cbDiscount.Enabled = True
