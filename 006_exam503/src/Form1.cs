@@ -591,7 +591,7 @@ namespace exam5_03
                 // The picture is read from disk by file name at run time rather than from
                 // resources. If mPic is still null or empty, the path names the folder itself, and
                 // Image.FromFile throws.
-                withBlock.Picture.Image = Image.FromFile("C:\\vb_project\\" + mPic);
+                withBlock.Picture.Image = Image.FromFile("C:/vb_project/" + mPic);
             }
 
         }
@@ -613,7 +613,7 @@ namespace exam5_03
                 withBlock.TextBox_Name.Focus();
                 // New restores the starting picture from disk, while the designer set the same
                 // starting picture from the embedded resource.
-                withBlock.Picture.Image = Image.FromFile("C:\\vb_project\\BMI.jpg");
+                withBlock.Picture.Image = Image.FromFile("C:/vb_project/BMI.jpg");
                 // mTxt is cleared here because Report reads it. Report stays disabled until the
                 // next Process, so the cleared value is never shown.
                 mPic = "";
