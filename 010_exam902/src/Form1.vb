@@ -181,8 +181,8 @@ Public Class Form1
                         txtGPA.Text = mGpa
                         ' The photo is looked up as c:\vb_project\<ID>.BMP, for example
                         ' c:\vb_project\6501.BMP.
-                        If My.Computer.FileSystem.FileExists("c:\vb_project\" & mID & ".BMP") Then
-                            stdPic.Image = System.Drawing.Image.FromFile("c:\vb_project\" & mID & ".BMP")
+                        If My.Computer.FileSystem.FileExists("c:/vb_project/" & mID & ".BMP") Then
+                            stdPic.Image = System.Drawing.Image.FromFile("c:/vb_project/" & mID & ".BMP")
                         End If
                 End Select
                 ' Stops at the first matching ID. Add refuses IDs that are already found.
