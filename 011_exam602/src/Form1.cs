@@ -36,9 +36,9 @@ namespace exam6_02
             // Each table starts from an empty string and is cleared after display, so every
             // message box shows one table only.
             string table = "";
-            // Tables 2 through 12 are shown one after another; each message box is modal, so the
+            // Tables 1 through 12 are shown one after another; each message box is modal, so the
             // next appears only after the previous is closed.
-            for (int number = 2; number <= 12; number++)
+            for (int number = 1; number <= 12; number++)
             {
                 for (int multiplier = 1; multiplier <= 12; multiplier++)
                 {
