@@ -7,6 +7,10 @@ Public Class Form1
     Const MONTH2 As Integer = 72
 
     Private Sub Calculate_Click(sender As Object, e As EventArgs) Handles Calculate.Click
+        If IsNumeric(Price.Text) = False Then
+            MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..")
+            Exit Sub
+        End If
         '//////////  Plan #1  ///////////
         mPrice = CSng(Price.Text) 'ราคารถยนต์
         Price.Text = Format(CDbl(mPrice), "#,##0.00") 'แสดงราคารถ

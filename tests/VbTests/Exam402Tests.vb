@@ -2,6 +2,10 @@ Public Class Exam402Tests
     <Fact>
     Public Sub PriceGivesBothPlans()
         Dim form As New exam4_02.Form1
+        Using dialogs As New Dialogs()
+            Click(form, "Calculate")
+            Assert.Equal({"กรุณากรอกข้อมูลให้ถูกต้อง.."}, dialogs.Texts)
+        End Using
         Ctl(form, "Price").Text = "100000"
         Click(form, "Calculate")
         Assert.Equal("100,000.00", Ctl(form, "Price").Text)
