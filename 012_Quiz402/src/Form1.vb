@@ -5,6 +5,10 @@ Public Class Form1
     Private Const MONTH3 As Integer = 36
 
     Private Sub BtnCalculate_Click(sender As Object, e As EventArgs) Handles BtnCalculate.Click
+        If IsNumeric(Price.Text) = False Then
+            MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..")
+            Exit Sub
+        End If
         ' จัดรูปแบบ Price
         mPrice = CSng(Price.Text)
         Price.Text = Format(mPrice, "#,##0.00")

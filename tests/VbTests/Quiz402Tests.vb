@@ -12,5 +12,9 @@ Public Class Quiz402Tests
         Click(form, "BtnNew")
         Assert.Equal("", Ctl(form, "Price").Text)
         Assert.Equal("", Ctl(form, "Net3").Text)
+        Using dialogs As New Dialogs()
+            Click(form, "BtnCalculate")
+            Assert.Equal({"กรุณากรอกข้อมูลให้ถูกต้อง.."}, dialogs.Texts)
+        End Using
     End Sub
 End Class
