@@ -9,10 +9,17 @@ Public Class Form1
         Dim i As Byte
         Dim INPUTS As String
         Dim MESSAGE As String = ""
+        Dim ANSWER As String
 
         For i = 0 To N
             INPUTS = "กรอกค่าตัวเลข : ตัวที่ " & i + 1
-            Digit(i) = InputBox(INPUTS, "กรอกชุดตัวเลข")
+            ' Text that is not a number asks for the same value again; Cancel or a blank answer
+            ' stops the input, and Input stays enabled to start over.
+            Do
+                ANSWER = InputBox(INPUTS, "กรอกชุดตัวเลข")
+                If ANSWER = "" Then Exit Sub
+            Loop Until IsNumeric(ANSWER)
+            Digit(i) = ANSWER
             MESSAGE = MESSAGE & Format(Digit(i), "N") & vbCrLf
         Next
         TextBoxOriginal.Text = MESSAGE
