@@ -13,7 +13,7 @@ namespace quiz7_01
 
         private void Button1_Click(object sender, EventArgs e)
         {
-            byte I;
+            int I;
             bool b1 = false;
             bool b2 = false;
             bool b3 = false;
@@ -22,8 +22,8 @@ namespace quiz7_01
             string s = Strings.Trim(txtPSW.Text);
             if (s.Length >= 8)
                 b1 = true;
-            byte last = checked((byte)Strings.Len(s));
-            for (I = 1; I <= last; I = checked((byte)(I + 1)))
+            int last = Strings.Len(s);
+            for (I = 1; I <= last; I++)
             {
                 // Codes 65-90 and 97-122 are the ASCII letters A-Z and a-z, so Thai or accented
                 // letters do not satisfy this check.
@@ -33,8 +33,8 @@ namespace quiz7_01
                     break;
                 }
             }
-            last = checked((byte)Strings.Len(s));
-            for (I = 1; I <= last; I = checked((byte)(I + 1)))
+            last = Strings.Len(s);
+            for (I = 1; I <= last; I++)
             {
                 // Codes 48-57 are the ASCII digits 0-9.
                 if (Strings.Asc(s.Substring(I - 1, 1)) >= 48 & Strings.Asc(s.Substring(I - 1, 1)) <= 57)
