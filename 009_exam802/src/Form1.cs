@@ -45,7 +45,7 @@ namespace exam8_02
             float max, min;
             // Divides by the fixed count 20, not Score.Length; with the shown scores the sum is
             // 1386, giving 69.3.
-            double avg = sum / 20.0f;
+            double avg = sum / 20.0;
             max = Conversions.ToSingle(Score[0]);
             min = Conversions.ToSingle(Score[0]);
             // Max and min start from the first score, so the scan begins at the second (i = 2,

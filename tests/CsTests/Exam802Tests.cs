@@ -16,8 +16,7 @@ namespace CsTests
             Assert.Equal("01.\t\t65", list[0]);
             Assert.Equal("20.\t\t72", list[19]);
             Click(form, "BtnProcess");
-            // 1386 / 20 is worked out in single precision and shown as a Double.
-            Assert.StartsWith("69.300003", Ctl(form, "LabelAvg").Text);
+            Assert.Equal("69.3", Ctl(form, "LabelAvg").Text);
             Assert.Equal("88 / 51", Ctl(form, "LabelMaxMin").Text);
         }
     }
