@@ -524,16 +524,18 @@ namespace exam5_03
 
         private void BtnProcess_Click(System.Object sender, System.EventArgs e)
         {
-            // Convert.ToSingle throws FormatException on text that is not a number and on an empty
-            // box, so Process fails before any state or control changes when either field is
-            // blank.
+            // An empty box, text that is not a number or a height of zero gives a message, and
+            // nothing changes.
+            if (!float.TryParse(TextBox_Weight.Text, out _) || !float.TryParse(TextBox_Tall.Text, out float tall) || tall == 0f)
+            {
+                MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..");
+                return;
+            }
             mWeight = Convert.ToSingle(TextBox_Weight.Text);
             mTall = Convert.ToSingle(TextBox_Tall.Text);
 
             // Height arrives in centimetres and is divided by 100 to get metres before squaring,
-            // e.g. 70 kg at 175 cm gives 70 / 1.75² ≈ 22.86. A height of zero makes the divisor
-            // zero, so mBMI becomes infinity (or NaN when weight is also zero) rather than
-            // throwing.
+            // e.g. 70 kg at 175 cm gives 70 / 1.75² ≈ 22.86.
             mBMI = (float)(mWeight / Math.Pow(mTall / 100, 2));
             {
                 var withBlock = this;
@@ -571,9 +573,8 @@ namespace exam5_03
                 }
                 else
                 {
-                    // Only a NaN BMI reaches this branch, since every real or infinite value
-                    // matches one of the comparisons above. mPic keeps whatever it held before, so
-                    // the picture load below then uses that earlier file name.
+                    // Only a NaN BMI could reach this branch, since every real or infinite value
+                    // matches one of the comparisons above, and the check on the input rules it out.
                     mTxt = "Error!";
                 }
                 // After a result is shown, Process is disabled and only New can re-enable it, so
@@ -589,8 +590,7 @@ namespace exam5_03
                 withBlock.TextBox_BMI.Text = "BMI = " + Conversions.ToString(mBMI);
                 withBlock.TextBox_Desc.Text = mTxt;
                 // The picture is read from disk by file name at run time rather than from
-                // resources. If mPic is still null or empty, the path names the folder itself, and
-                // Image.FromFile throws.
+                // resources.
                 withBlock.Picture.Image = Image.FromFile("C:/vb_project/" + mPic);
             }
 

@@ -43,6 +43,17 @@ namespace CsTests
         }
 
         [Fact]
+        public void EmptyOrZeroInputGetsAMessageAndNoResult()
+        {
+            using (var dialogs = new Dialogs())
+            {
+                Assert.True(Ctl(Processed("", "175"), "BtnProcess").Enabled);
+                Assert.True(Ctl(Processed("70", "0"), "BtnProcess").Enabled);
+                Assert.Equal(new[] { "กรุณากรอกข้อมูลให้ถูกต้อง..", "กรุณากรอกข้อมูลให้ถูกต้อง.." }, dialogs.Texts);
+            }
+        }
+
+        [Fact]
         public void ReportNamesThePersonAndBandThenNewClears()
         {
             var form = Processed("90", "170");
