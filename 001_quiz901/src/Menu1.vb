@@ -1,5 +1,9 @@
 Public Class Menu1
     Dim mAcc_no As String = ""
+    Dim mName As String
+    Dim mTel As String
+    Dim mBalance As Double
+    Dim mStatus As String
     Dim mFound As Boolean = False
     Dim mAmount As Double
     Dim mDate As Date = Date.Now()
@@ -13,17 +17,23 @@ Public Class Menu1
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
             Exit Sub
         End If
-        FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
-        Do Until EOF(1)
-            ' Input reads one comma-delimited field per call, and each saved record holds five
-            ' fields, so every field is compared with the typed number.
-            Input(1, mAcc_no)
-            If mAcc_no = TextAcc_no.Text Then
-                mFound = True
-                Exit Do
-            End If
-        Loop
-        FileClose(1)
+        ' Before the first account is saved there is no master file, so nothing is a duplicate.
+        If My.Computer.FileSystem.FileExists("c:/vb_project/dat/acc-mas.txt") Then
+            FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
+            Do Until EOF(1)
+                ' Each saved record holds five fields, and only the account number is compared.
+                Input(1, mAcc_no)
+                Input(1, mName)
+                Input(1, mTel)
+                Input(1, mBalance)
+                Input(1, mStatus)
+                If mAcc_no = TextAcc_no.Text Then
+                    mFound = True
+                    Exit Do
+                End If
+            Loop
+            FileClose(1)
+        End If
 
         If mFound = True Then
             MessageBox.Show("รหัสบัญชีซ้ำ....โปรดตรวจสอบ")
@@ -37,6 +47,9 @@ Public Class Menu1
 
     Private Sub TextAmount_LostFocus(sender As Object, e As EventArgs) Handles TextAmount.LostFocus
         Dim pAmount As String = TextAmount.Text
+        ' Date and time are filled only while the amount is valid, and Save needs both.
+        TextDate.Clear()
+        TextTime.Clear()
         If pAmount = "" Or IsNumeric(pAmount) = False Then
             MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..")
             Exit Sub

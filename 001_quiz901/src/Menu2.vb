@@ -15,24 +15,27 @@ Public Class Menu2
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
             Exit Sub
         End If
-        FileOpen(1, "c:\vb_project\dat\acc-mas.txt",
-                 OpenMode.Input)
-        While Not EOF(1)
-            Input(1, mAcc_no)
-            Input(1, mName)
-            Input(1, mTel)
-            ' Each record is five fields in this order, matching the WriteLine in cmdSave_Click.
-            Input(1, mBalance)
-            Input(1, mStatus)
+        ' Before the first account is saved there is no master file, so no account is found.
+        If My.Computer.FileSystem.FileExists("c:/vb_project/dat/acc-mas.txt") Then
+            FileOpen(1, "c:\vb_project\dat\acc-mas.txt",
+                     OpenMode.Input)
+            While Not EOF(1)
+                Input(1, mAcc_no)
+                Input(1, mName)
+                Input(1, mTel)
+                ' Each record is five fields in this order, matching the WriteLine in cmdSave_Click.
+                Input(1, mBalance)
+                Input(1, mStatus)
 
-            If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
-                mFound = True
-                TextAcc_no.Enabled = False
-                Exit While
-            End If
-        End While
+                If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
+                    mFound = True
+                    TextAcc_no.Enabled = False
+                    Exit While
+                End If
+            End While
 
-        FileClose(1)
+            FileClose(1)
+        End If
 
         If Not mFound Then
             MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")
@@ -49,7 +52,7 @@ Public Class Menu2
     End Sub
 
     Private Sub TextAmount_LostFocus(sender As Object, e As EventArgs) Handles TextAmount.LostFocus
-        If TextAmount.Text = "" Then
+        If IsNumeric(TextAmount.Text) = False OrElse CDbl(TextAmount.Text) < 0 Then
             MessageBox.Show("กรุณากรอกยอดเงินฝาก...")
             Exit Sub
         End If
@@ -74,7 +77,8 @@ Public Class Menu2
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        If TextAmount.Text = "" Or TextDate.Text = "" Or TextTime.Text = "" Then
+        ' The amount box stays enabled until its amount has been added to the balance.
+        If TextAmount.Enabled Or TextAmount.Text = "" Or TextDate.Text = "" Or TextTime.Text = "" Then
             MessageBox.Show("กรุณากรอกข้อมูลให้ครบถ้วน")
             Exit Sub
         End If

@@ -27,26 +27,29 @@ Public Class Menu3
 
         'find NO of accountatcc-mas---------------------------------
         mFound = False
-        FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
+        ' Before the first account is saved there is no master file, so no account is found.
+        If My.Computer.FileSystem.FileExists("c:/vb_project/dat/acc-mas.txt") Then
+            FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
 
-        ' Each record is five fields in this order. The save loop must read them in the same
-        ' order.
-        While Not EOF(1)
-            Input(1, mAcc_no)
-            Input(1, mName)
-            Input(1, mTel)
-            Input(1, mBalance)
-            Input(1, mStatus)
+            ' Each record is five fields in this order. The save loop must read them in the same
+            ' order.
+            While Not EOF(1)
+                Input(1, mAcc_no)
+                Input(1, mName)
+                Input(1, mTel)
+                Input(1, mBalance)
+                Input(1, mStatus)
 
-            ' The first Active match wins, and the account box is then locked.
-            If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
-                mFound = True
-                TextAcc_no.Enabled = False
-                Exit While
-            End If
+                ' The first Active match wins, and the account box is then locked.
+                If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
+                    mFound = True
+                    TextAcc_no.Enabled = False
+                    Exit While
+                End If
 
-        End While
-        FileClose(1)
+            End While
+            FileClose(1)
+        End If
 
         If Not mFound Then
             MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")
@@ -71,13 +74,13 @@ Public Class Menu3
     Private Sub TextAmount_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextAmount.LostFocus
         Dim nAmount As Double = 0.0
         'validate TextAmoutn not null------------------------
-        If TextAmount.Text = "" Then
+        If IsNumeric(TextAmount.Text) = False Then
             MessageBox.Show("กรุณากรอกยอดเงินถอน...")
             Exit Sub
         End If
 
-        ' An amount equal to the balance is allowed.
-        If CDbl(TextAmount.Text) > CDbl(TextBalance.Text) Then
+        ' An amount equal to the balance is allowed; a negative one is not.
+        If CDbl(TextAmount.Text) > CDbl(TextBalance.Text) Or CDbl(TextAmount.Text) < 0 Then
             MessageBox.Show("Error...กรุณากรอกยอดเงินถอนใหม่")
             Exit Sub
         End If
@@ -105,6 +108,11 @@ Public Class Menu3
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        ' The amount box stays enabled until its amount has been taken from the balance.
+        If TextAmount.Enabled Or TextAmount.Text = "" Or TextDate.Text = "" Or TextTime.Text = "" Then
+            MessageBox.Show("กรุณากรอกข้อมูลให้ครบถ้วน")
+            Exit Sub
+        End If
 
         'save รายการถอนลงin file ------------------------------
         FileOpen(2, "c:\vb_project\dat\acc-trn.txt", OpenMode.Append)

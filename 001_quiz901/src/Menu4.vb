@@ -23,24 +23,27 @@ Public Class Menu4
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
             Exit Sub
         End If
-        FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
-        Do While EOF(1) = False
-            ' Each master record holds five fields in this order; reading them in another order
-            ' shifts every later field.
-            Input(1, mAcc_no)
-            Input(1, mName)
-            Input(1, mTel)
-            Input(1, mBalance)
-            Input(1, mStatus)
-            If (mAcc_no = Me.TextAcc_no.Text) Then
-                mFound = True
-                ' Disabling the box stops another lookup on later focus loss; cmdReturn re-enables
-                ' it.
-                Me.TextAcc_no.Enabled = False
-                Exit Do
-            End If
-        Loop
-        FileClose(1)
+        ' Before the first account is saved there is no master file, so no account is found.
+        If My.Computer.FileSystem.FileExists("c:/vb_project/dat/acc-mas.txt") Then
+            FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
+            Do While EOF(1) = False
+                ' Each master record holds five fields in this order; reading them in another order
+                ' shifts every later field.
+                Input(1, mAcc_no)
+                Input(1, mName)
+                Input(1, mTel)
+                Input(1, mBalance)
+                Input(1, mStatus)
+                If (mAcc_no = Me.TextAcc_no.Text) Then
+                    mFound = True
+                    ' Disabling the box stops another lookup on later focus loss; cmdReturn re-enables
+                    ' it.
+                    Me.TextAcc_no.Enabled = False
+                    Exit Do
+                End If
+            Loop
+            FileClose(1)
+        End If
         If (mFound = False) Then
             MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")
             Exit Sub

@@ -16,25 +16,28 @@ Public Class Menu5
         If strAcc_no.Length <> 5 Then
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
         Else
-            FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
+            ' Before the first account is saved there is no master file, so no account is found.
+            If My.Computer.FileSystem.FileExists("c:/vb_project/dat/acc-mas.txt") Then
+                FileOpen(1, "c:\vb_project\dat\acc-mas.txt", OpenMode.Input)
 
-            ' Each record holds five fields in this order, and the rewrite must write them back in
-            ' the same order.
-            Do While Not EOF(1)
-                Input(1, mAcc_no)
-                Input(1, mName)
-                Input(1, mTel)
-                Input(1, mBalance)
-                Input(1, mStatus)
+                ' Each record holds five fields in this order, and the rewrite must write them back in
+                ' the same order.
+                Do While Not EOF(1)
+                    Input(1, mAcc_no)
+                    Input(1, mName)
+                    Input(1, mTel)
+                    Input(1, mBalance)
+                    Input(1, mStatus)
 
-                ' Only an Active account matches, so a closed account reads as not found.
-                If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
-                    mFound = True
-                    TextAcc_no.Enabled = False
-                    Exit Do
-                End If
-            Loop
-            FileClose(1)
+                    ' Only an Active account matches, so a closed account reads as not found.
+                    If mAcc_no = TextAcc_no.Text And mStatus = "Active" Then
+                        mFound = True
+                        TextAcc_no.Enabled = False
+                        Exit Do
+                    End If
+                Loop
+                FileClose(1)
+            End If
 
             If mFound = False Then
                 MessageBox.Show("ไม่พบเลขที่บัญชีดังกล่าว....")

@@ -15,6 +15,7 @@ Public Class Quiz901Tests
     <Fact>
     Public Sub OpenAccountWritesMasterAndLogThenRefusesTheSameNumber()
         Using data As New DataFolder, dialogs As New Dialogs()
+            IO.File.Delete(IO.Path.Combine(data.Root, "c:/vb_project/dat/acc-mas.txt"))
             Dim form As New quiz9_01.Menu1
             Type(form, "TextAcc_no", "12345")
             Ctl(form, "TextName").Text = "Somchai"
@@ -35,9 +36,14 @@ Public Class Quiz901Tests
             Dim form As New quiz9_01.Menu1
             Type(form, "TextAcc_no", "123")
             Type(form, "TextAcc_no", "12345")
+            Ctl(form, "TextName").Text = "Somchai"
+            Ctl(form, "TextTel").Text = "0812345678"
+            Type(form, "TextAmount", "1500")
             Type(form, "TextAmount", "400")
-            Assert.Equal({"เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก", "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท"}, dialogs.Texts)
             Assert.Equal("", Ctl(form, "TextDate").Text)
+            Click(form, "cmdSave")
+            Assert.Equal({"เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก", "ยอดเงินเปิดบัญชีขั้นต่ำ 500 บาท", "กรุณากรอกข้อมูลให้ครบถ้วน"}, dialogs.Texts)
+            Assert.Equal("", data.Read("dat/acc-mas.txt"))
         End Using
     End Sub
 
@@ -47,6 +53,11 @@ Public Class Quiz901Tests
             data.Write("dat/acc-mas.txt", Account)
             Dim form As New quiz9_01.Menu2
             Type(form, "TextAcc_no", "12345")
+            Assert.Equal("1,500.00", Ctl(form, "TextBalance").Text)
+            Type(form, "TextAmount", "abc")
+            Click(form, "cmdSave")
+            Type(form, "TextAmount", "-100")
+            Assert.Equal({"กรุณากรอกยอดเงินฝาก...", "กรุณากรอกข้อมูลให้ครบถ้วน", "กรุณากรอกยอดเงินฝาก..."}, dialogs.Texts)
             Assert.Equal("1,500.00", Ctl(form, "TextBalance").Text)
             Type(form, "TextAmount", "250")
             Assert.Equal("1,750.00", Ctl(form, "TextBalance").Text)
@@ -61,9 +72,13 @@ Public Class Quiz901Tests
         Using data As New DataFolder, dialogs As New Dialogs()
             data.Write("dat/acc-mas.txt", Account)
             Dim form As New quiz9_01.Menu3
+            Click(form, "cmdSave")
             Type(form, "TextAcc_no", "12345")
+            Type(form, "TextAmount", "abc")
+            Type(form, "TextAmount", "-100")
             Type(form, "TextAmount", "2000")
-            Assert.Equal({"Error...กรุณากรอกยอดเงินถอนใหม่"}, dialogs.Texts)
+            Assert.Equal({"กรุณากรอกข้อมูลให้ครบถ้วน", "กรุณากรอกยอดเงินถอน...", "Error...กรุณากรอกยอดเงินถอนใหม่", "Error...กรุณากรอกยอดเงินถอนใหม่"}, dialogs.Texts)
+            Assert.Equal("", data.Read("dat/acc-trn.txt"))
             Type(form, "TextAmount", "500")
             Assert.Equal("1,000.00", Ctl(form, "TextBalance").Text)
             Click(form, "cmdSave")
