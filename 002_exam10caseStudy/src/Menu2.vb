@@ -45,6 +45,10 @@ Public Class Menu2
     '**********************************************************************************************************
     'เมื่อคลิกปุ่ม Next เพื่อเก็บข้อมูลลงใน Temp File
     Private Sub BtnNext_Click(sender As Object, e As EventArgs) Handles BtnNext.Click
+        ' Work the line out from the boxes as they are now, even if the discount box was never left.
+        cbDiscount_LostFocus(cbDiscount, e)
+        If txtNet.Text = "" Then Exit Sub
+        mTotal += mNet
         FileOpen(2, "c:\vb_project\DAT\Temp.txt", OpenMode.Append)
         ' Field order here must match the six Input calls in BtnSave_Click, which read each record
         ' back in this same order.
@@ -57,8 +61,7 @@ Public Class Menu2
         Dim sAmount As String = Format(mAmount, "##")
         Dim sDiscount As String = Format(mDiscount, "N")
         Dim sNet As String = Format(mNet, "N")
-        ' This total already includes the current line, because the discount box's LostFocus added
-        ' its net.
+        ' This total already includes the current line's net, added above.
         Dim sTotal As String = Format(mTotal, "N")
 
         'จัดรูปแบบตัวแปรที่เป็น String ใข้ฟังก์ชัน Pad
@@ -74,6 +77,7 @@ Public Class Menu2
         ClearTextBox()
         txtAmount.Enabled = False
         cbDiscount.Enabled = False
+        BtnNext.Enabled = False
     End Sub
     '**********************************************************************************************************
     'เขียนข้อมูลจาก Temp.txt ลง SaleTRN
@@ -111,7 +115,7 @@ Public Class Menu2
             AddHandler pd.PrintPage, AddressOf PrintText    ' create event Print and then assign worker
             pd.Print()
         Catch ex As Exception
-            MessageBox.Show("Problem for printing", ex.ToString)
+            MessageBox.Show(ex.ToString, "Problem for printing")
         End Try
 
         ClearTextBox()
@@ -121,7 +125,9 @@ Public Class Menu2
     End Sub
     Private Sub PrintText(sender As Object, prn As PrintPageEventArgs)
         'PrintPageEventAgrs contains param for printing: Graphics and HasMorePage
-        prn.Graphics.DrawString(TextBox1.Text, New Font("Courier New", 9, FontStyle.Regular), Brushes.Black, 120, 120)
+        Using receiptFont As New Font("Courier New", 9, FontStyle.Regular)
+            prn.Graphics.DrawString(TextBox1.Text, receiptFont, Brushes.Black, 120, 120)
+        End Using
         ' The whole receipt is drawn on one page.
         prn.HasMorePages = False
     End Sub
@@ -156,11 +162,11 @@ Public Class Menu2
         mFound = False
         While Not EOF(1)
             Input(1, mCode)
+            Input(1, mDesc)
+            Input(1, mPrice)
+            Input(1, mFileName)
             If mCode = txtCode.Text Then
                 mFound = True
-                Input(1, mDesc)
-                Input(1, mPrice)
-                Input(1, mFileName)
                 txtDesc.Text = mDesc
                 txtUnitPrice.Text = Format(mPrice, "N")
                 If My.Computer.FileSystem.FileExists("c:/vb_project/PIC/" & mFileName) Then
@@ -176,6 +182,8 @@ Public Class Menu2
         End While
         FileClose(1)
         If mFound = False Then
+            ' The fields now hold the file's last record, so no line may be added from them.
+            BtnNext.Enabled = False
             MessageBox.Show("ไม่พบข้อมูล...", "Error")
         Else
         End If
@@ -186,6 +194,11 @@ Public Class Menu2
     Private Sub cbDiscount_LostFocus(sender As Object, e As EventArgs) Handles cbDiscount.LostFocus
         Dim mSelect As String = cbDiscount.Text
         Dim mDis As Single
+        If IsNumeric(txtAmount.Text) = False Then
+            txtNet.Clear()
+            MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..")
+            Exit Sub
+        End If
         ' Int rounds down, so 2.7 becomes 2.
         mAmount = Int(txtAmount.Text)
         ' Any text other than these three leaves mDis at 0, so no discount applies.
@@ -200,8 +213,6 @@ Public Class Menu2
         ' Example: price 1,200, amount 3 and 10% give a discount of 360 and a net of 3,240.
         mDiscount = mPrice * mAmount * mDis
         mNet = (mPrice * mAmount) - mDiscount
-        ' The running total is reset only in Menu2_Load and ClearTempFile.
-        mTotal += mNet
         txtNet.Text = Format(mNet, "N")
     End Sub
     '*****************************************************************************

@@ -18,9 +18,13 @@ Public Class Exam10CaseStudyTests
             Assert.Equal("RAM DDR4 8GB", Ctl(form, "txtDesc").Text)
             Assert.Equal("1,200.00", Ctl(form, "txtUnitPrice").Text)
             Assert.Equal("3,240.00", Ctl(form, "txtNet").Text)
+            Raise(Ctl(form, "cbDiscount"), "LostFocus")
             Click(form, "BtnNext")
-            Sell(form, "H004", "2", "-")
-            Assert.Equal("500.00", Ctl(form, "txtNet").Text)
+            Assert.False(Ctl(form, "BtnNext").Enabled)
+            ' The second line goes straight from the amount to Next, never entering the discount box.
+            Ctl(form, "txtCode").Text = "H004"
+            Raise(Ctl(form, "txtCode"), "Validating", New CancelEventArgs)
+            Ctl(form, "txtAmount").Text = "2"
             Click(form, "BtnNext")
             Dim receipt = Ctl(form, "TextBox1").Text
             Assert.Contains("H002 RAM DDR4 8GB          1,200.00         3    360.00  3,240.00    3,240.00", receipt)
@@ -39,6 +43,7 @@ Public Class Exam10CaseStudyTests
     Public Sub UnknownCodeIsNotFoundAndCancelClearsTheTempFile()
         Using data As New DataFolder, dialogs As New Dialogs()
             Dim form As New exam10_caseStudy.Menu2
+            Sell(form, "H001", "", "5")
             Sell(form, "H001", "1", "5")
             Click(form, "BtnNext")
             Assert.NotEqual("", data.Read("dat/Temp.txt"))
@@ -46,7 +51,7 @@ Public Class Exam10CaseStudyTests
             Assert.Equal("", data.Read("dat/Temp.txt"))
             Ctl(form, "txtCode").Text = "X999"
             Raise(Ctl(form, "txtCode"), "Validating", New CancelEventArgs)
-            Assert.Equal({"ไม่พบข้อมูล..."}, dialogs.Texts)
+            Assert.Equal({"กรุณากรอกข้อมูลให้ถูกต้อง..", "ไม่พบข้อมูล..."}, dialogs.Texts)
         End Using
     End Sub
 End Class
