@@ -38,6 +38,11 @@ Public Class Form1
     End Sub
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
+        ' The GPA is checked before any file is opened, so a wrong one leaves the files as they were.
+        If IsNumeric(txtGPA.Text) = False Then
+            MessageBox.Show("กรุณากรอกข้อมูลให้ถูกต้อง..", "Error")
+            Exit Sub
+        End If
         If mAction = "ADD" Then
             FileOpen(1, "c:\vb_project\DAT\course.txt", OpenMode.Append)
             WriteLine(1, txtID.Text, txtName.Text, txtClassNo.Text, txtEmail.Text, CSng(txtGPA.Text))
@@ -58,7 +63,7 @@ Public Class Form1
                     mName = txtName.Text
                     mClassNo = txtClassNo.Text
                     mEmail = txtEmail.Text
-                    ' txtGPA must hold text CSng accepts, such as "3.25". Otherwise CSng throws.
+                    ' txtGPA holds a number such as "3.25", checked at the top of Save.
                     mGpa = CSng(txtGPA.Text)
                 End If
                 ' Every record is copied, changed or not, so the temporary file holds the whole
@@ -167,20 +172,23 @@ Public Class Form1
         mFound = False
         While Not EOF(1)
             Input(1, mID)
+            Input(1, mName)
+            Input(1, mClassNo)
+            Input(1, mEmail)
+            Input(1, mGpa)
             If mID = txtID.Text Then
                 mFound = True
                 Select Case mAction
                     Case "DELETE", "EDIT", "INQUIRY"
-                        Input(1, mName)
-                        Input(1, mClassNo)
-                        Input(1, mEmail)
-                        Input(1, mGpa)
                         txtName.Text = mName
                         txtClassNo.Text = mClassNo
                         txtEmail.Text = mEmail
                         txtGPA.Text = mGpa
                         ' The photo is looked up as c:\vb_project\<ID>.BMP, for example
-                        ' c:\vb_project\6501.BMP.
+                        ' c:\vb_project\6501.BMP. The photo shown before is let go first, so a student
+                        ' without one shows none.
+                        If stdPic.Image IsNot Nothing Then stdPic.Image.Dispose()
+                        stdPic.Image = Nothing
                         If My.Computer.FileSystem.FileExists("c:/vb_project/" & mID & ".BMP") Then
                             stdPic.Image = System.Drawing.Image.FromFile("c:/vb_project/" & mID & ".BMP")
                         End If
@@ -235,6 +243,8 @@ Public Class Form1
         txtClassNo.Clear()
         txtEmail.Clear()
         txtGPA.Clear()
+        ' Dispose releases the photo's file as well as its memory.
+        If stdPic.Image IsNot Nothing Then stdPic.Image.Dispose()
         stdPic.Image = Nothing
 
     End Sub

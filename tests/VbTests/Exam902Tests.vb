@@ -13,6 +13,8 @@ Public Class Exam902Tests
         Using data As New DataFolder, dialogs As New Dialogs()
             Dim form = Started()
             Click(form, "BtnAdd")
+            Type(form, "txtID", "6501")
+            Click(form, "BtnSave")
             For Each student In {({"6501", "Somchai", "6/1-5", "somchai@mail.com", "3.25"}), ({"6502", "Suda", "6/1-6", "suda@mail.com", "3.5"})}
                 Type(form, "txtID", student(0))
                 Ctl(form, "txtName").Text = student(1)
@@ -23,7 +25,7 @@ Public Class Exam902Tests
             Next
             Assert.Equal(Records, data.Read("DAT/course.txt"))
             Type(form, "txtID", "6501")
-            Assert.Equal({"รหัสซ้ำ....โปรดตรวจสอบ"}, dialogs.Texts)
+            Assert.Equal({"กรุณากรอกข้อมูลให้ถูกต้อง..", "รหัสซ้ำ....โปรดตรวจสอบ"}, dialogs.Texts)
         End Using
     End Sub
 
@@ -42,7 +44,8 @@ Public Class Exam902Tests
             Assert.Equal("3.5", Ctl(form, "txtGPA").Text)
             Assert.NotNull(CType(Ctl(form, "stdPic"), PictureBox).Image)
             Type(form, "txtID", "9999")
-            Assert.Equal({"ไม่พบข้อมูล..."}, dialogs.Texts)
+            Type(form, "txtID", "6/1-6")
+            Assert.Equal({"ไม่พบข้อมูล...", "ไม่พบข้อมูล..."}, dialogs.Texts)
         End Using
     End Sub
 
@@ -53,6 +56,9 @@ Public Class Exam902Tests
             Dim form = Started()
             Click(form, "BtnEdit")
             Type(form, "txtID", "6501")
+            Ctl(form, "txtGPA").Text = ""
+            Click(form, "BtnSave")
+            Assert.Equal({"กรุณากรอกข้อมูลให้ถูกต้อง.."}, dialogs.Texts)
             Ctl(form, "txtName").Text = "Somchai Jaidee"
             Ctl(form, "txtGPA").Text = "3.75"
             Click(form, "BtnSave")
