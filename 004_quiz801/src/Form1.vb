@@ -14,7 +14,7 @@ Public Class Form1
         For i = 0 To N
             INPUTS = "กรอกค่าตัวเลข : ตัวที่ " & i + 1
             ' Text that is not a number asks for the same value again; Cancel or a blank answer
-            ' stops the input, and Input stays enabled to start over.
+            ' stops the input, and the Input button stays enabled to start over.
             Do
                 ANSWER = InputBox(INPUTS, "กรอกชุดตัวเลข")
                 If ANSWER = "" Then Exit Sub
