@@ -3,7 +3,6 @@ using System.Diagnostics;
 using System.Drawing;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace exam8_02
 {
@@ -44,14 +43,14 @@ namespace exam8_02
             SuspendLayout();
             // Label4
             _Label4.AutoSize = true;
-            _Label4.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _Label4.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _Label4.Location = new Point(149, 23);
             _Label4.Name = "Label4";
             _Label4.Size = new Size(51, 18);
             _Label4.TabIndex = 15;
             _Label4.Text = "คะแนน";
             // BtnProcess
-            _BtnProcess.Font = new Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _BtnProcess.Font = new Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _BtnProcess.Location = new Point(152, 270);
             _BtnProcess.Name = "BtnProcess";
             _BtnProcess.Size = new Size(75, 29);
@@ -60,7 +59,7 @@ namespace exam8_02
             _BtnProcess.UseVisualStyleBackColor = true;
             // LabelMaxMin
             _LabelMaxMin.AutoSize = true;
-            _LabelMaxMin.Font = new Font("Tahoma", 24f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _LabelMaxMin.Font = new Font("Tahoma", 24f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _LabelMaxMin.ForeColor = Color.Brown;
             _LabelMaxMin.Location = new Point(270, 203);
             _LabelMaxMin.Name = "LabelMaxMin";
@@ -69,7 +68,7 @@ namespace exam8_02
             _LabelMaxMin.Text = "Max / Min";
             // LabelAvg
             _LabelAvg.AutoSize = true;
-            _LabelAvg.Font = new Font("Tahoma", 24f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _LabelAvg.Font = new Font("Tahoma", 24f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _LabelAvg.ForeColor = Color.Brown;
             _LabelAvg.Location = new Point(275, 82);
             _LabelAvg.Name = "LabelAvg";
@@ -78,7 +77,7 @@ namespace exam8_02
             _LabelAvg.Text = "Average";
             // Label3
             _Label3.AutoSize = true;
-            _Label3.Font = new Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _Label3.Font = new Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _Label3.Location = new Point(273, 163);
             _Label3.Name = "Label3";
             _Label3.Size = new Size(147, 19);
@@ -86,7 +85,7 @@ namespace exam8_02
             _Label3.Text = "คะแนนสูงสุด / ต่ำสุด";
             // Label2
             _Label2.AutoSize = true;
-            _Label2.Font = new Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _Label2.Font = new Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _Label2.Location = new Point(273, 49);
             _Label2.Name = "Label2";
             _Label2.Size = new Size(89, 19);
@@ -94,14 +93,14 @@ namespace exam8_02
             _Label2.Text = "คะแนนเฉลี่ย";
             // Label1
             _Label1.AutoSize = true;
-            _Label1.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _Label1.Font = new Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _Label1.Location = new Point(47, 23);
             _Label1.Name = "Label1";
             _Label1.Size = new Size(42, 18);
             _Label1.TabIndex = 9;
             _Label1.Text = "ลำดับ";
             // TextBox1
-            _TextBox1.Font = new Font("Tahoma", 9.75f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte(222));
+            _TextBox1.Font = new Font("Tahoma", 9.75f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             _TextBox1.Location = new Point(48, 49);
             _TextBox1.Multiline = true;
             _TextBox1.Name = "TextBox1";
@@ -155,18 +154,16 @@ namespace exam8_02
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler value1 = BtnProcess_Click;
-                var dA = _BtnProcess;
-                if (dA is not null)
+                EventHandler handler = BtnProcess_Click;
+                if (_BtnProcess is not null)
                 {
-                    dA.Click -= value1;
+                    _BtnProcess.Click -= handler;
                 }
 
                 _BtnProcess = value;
-                dA = _BtnProcess;
-                if (dA is not null)
+                if (_BtnProcess is not null)
                 {
-                    dA.Click += value1;
+                    _BtnProcess.Click += handler;
                 }
             }
         }

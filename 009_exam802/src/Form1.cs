@@ -25,7 +25,7 @@ namespace exam8_02
             {
                 // The float counter i runs 1..20 and maps to index i - 1; "0#" pads it to two
                 // digits, so 1 shows as "01".
-                str = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(str + Strings.Format(i, "0#") + ".\t\t", Score[checked((int)Math.Round((double)(i - 1.0f)))]), "\r\n"));
+                str = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(str + Strings.Format(i, "0#") + ".\t\t", Score[checked((int)Math.Round(i - 1.0f))]), "\r\n"));
                 i += 1.0f;
             }
             while (!(i > 20.0f));
@@ -38,7 +38,7 @@ namespace exam8_02
             float sum = default;
             do
             {
-                sum = Conversions.ToSingle(Operators.AddObject(sum, Score[checked((int)Math.Round((double)(i - 1.0f)))]));
+                sum = Conversions.ToSingle(Operators.AddObject(sum, Score[checked((int)Math.Round(i - 1.0f))]));
                 i += 1.0f;
             }
             while (!(i > 20.0f));
@@ -53,10 +53,10 @@ namespace exam8_02
             i = 2.0f;
             do
             {
-                if (Operators.ConditionalCompareObjectGreater(Score[checked((int)Math.Round((double)(i - 1.0f)))], max, false))
-                    max = Conversions.ToSingle(Score[checked((int)Math.Round((double)(i - 1.0f)))]);
-                if (Operators.ConditionalCompareObjectLess(Score[checked((int)Math.Round((double)(i - 1.0f)))], min, false))
-                    min = Conversions.ToSingle(Score[checked((int)Math.Round((double)(i - 1.0f)))]);
+                if (Operators.ConditionalCompareObjectGreater(Score[checked((int)Math.Round(i - 1.0f))], max, false))
+                    max = Conversions.ToSingle(Score[checked((int)Math.Round(i - 1.0f))]);
+                if (Operators.ConditionalCompareObjectLess(Score[checked((int)Math.Round(i - 1.0f))], min, false))
+                    min = Conversions.ToSingle(Score[checked((int)Math.Round(i - 1.0f))]);
                 i += 1.0f;
             }
             while (!(i > 20.0f));

@@ -1,7 +1,5 @@
 using System;
 using System.Diagnostics;
-using System.Runtime.CompilerServices;
-using System.Threading;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace exam8_02.My {
@@ -111,7 +109,7 @@ namespace exam8_02.My {
             
             [global::System.ComponentModel.EditorBrowsable(global::System.ComponentModel.EditorBrowsableState.Never)]
             public override bool Equals(object o) {
-                return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
             
             [global::System.ComponentModel.EditorBrowsable(global::System.ComponentModel.EditorBrowsableState.Never)]
@@ -176,7 +174,7 @@ namespace exam8_02.My {
             [global::System.ComponentModel.EditorBrowsable(global::System.ComponentModel.EditorBrowsableState.Never)]
             [DebuggerHidden()]
             public override bool Equals(object o) {
-                return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
             
             [global::System.ComponentModel.EditorBrowsable(global::System.ComponentModel.EditorBrowsableState.Never)]
@@ -229,7 +227,7 @@ namespace exam8_02.My {
         
         private static bool addedHandler;
         
-        private static object addedHandlerLockObject = RuntimeHelpers.GetObjectValue(new object());
+        private static object addedHandlerLockObject = new object();
 
         public MySettings() {
         }
@@ -245,19 +243,10 @@ namespace exam8_02.My {
         public static MySettings Default {
             get {
                 if (!(addedHandler)) {
-                    object obj = addedHandlerLockObject;
-                    ObjectFlowControl.CheckForSyncLockOnValueType(obj);
-                    bool flag = false;
-                    try {
-                        Monitor.Enter(obj, ref flag);
+                    lock (addedHandlerLockObject) {
                         if (!(addedHandler)) {
                             My.MyProject.Application.Shutdown += new global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
                             addedHandler = true;
-                        }
-                    }
-                    finally {
-                        if (flag) {
-                            Monitor.Exit(obj);
                         }
                     }
                 }
