@@ -77,15 +77,13 @@ namespace quiz7_01 {
             }
             [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set {
-                global::System.EventHandler value2 = new global::System.EventHandler(this.Button1_Click);
-                var _Button1_Temp = this._Button1;
-                if (_Button1_Temp != null) {
-                    _Button1_Temp.Click -= value2;
+                global::System.EventHandler handler = new global::System.EventHandler(this.Button1_Click);
+                if (this._Button1 != null) {
+                    this._Button1.Click -= handler;
                 }
                 this._Button1 = value;
-                _Button1_Temp = this._Button1;
-                if (_Button1_Temp != null) {
-                    _Button1_Temp.Click += value2;
+                if (this._Button1 != null) {
+                    this._Button1.Click += handler;
                 }
             }
         }

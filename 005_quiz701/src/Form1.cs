@@ -22,8 +22,7 @@ namespace quiz7_01
             string s = Strings.Trim(txtPSW.Text);
             if (s.Length >= 8)
                 b1 = true;
-            int last = Strings.Len(s);
-            for (I = 1; I <= last; I++)
+            for (I = 1; I <= Strings.Len(s); I++)
             {
                 // Codes 65-90 and 97-122 are the ASCII letters A-Z and a-z, so Thai or accented
                 // letters do not satisfy this check.
@@ -33,8 +32,7 @@ namespace quiz7_01
                     break;
                 }
             }
-            last = Strings.Len(s);
-            for (I = 1; I <= last; I++)
+            for (I = 1; I <= Strings.Len(s); I++)
             {
                 // Codes 48-57 are the ASCII digits 0-9.
                 if (Strings.Asc(s.Substring(I - 1, 1)) >= 48 & Strings.Asc(s.Substring(I - 1, 1)) <= 57)

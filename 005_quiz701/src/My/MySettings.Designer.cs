@@ -8,7 +8,7 @@ namespace quiz7_01.My {
     internal sealed class MySettings : global::System.Configuration.ApplicationSettingsBase {
         private static bool addedHandler;
         private static MySettings defaultInstance = ((MySettings)(global::System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings())));
-        private static object addedHandlerLockObject = global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(new object());
+        private static object addedHandlerLockObject = new object();
         
         public MySettings() {
         }
@@ -28,8 +28,6 @@ namespace quiz7_01.My {
                 // Add a handler to automatically save the
                 // settings when the application exits.
                 if ((addedHandler == false)) {
-                    object addedHandlerLockObject = MySettings.addedHandlerLockObject;
-                    global::Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(addedHandlerLockObject);
                     lock (addedHandlerLockObject) {
                         if ((addedHandler == false)) {
                             MyProject.Application.Shutdown += new global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(AutoSaveSettings);
