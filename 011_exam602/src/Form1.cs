@@ -81,7 +81,7 @@ namespace exam6_02
             // Label1
             // 
             Label1.AutoSize = true;
-            Label1.Font = new global::System.Drawing.Font("Tahoma", 20.25f, global::System.Drawing.FontStyle.Regular, global::System.Drawing.GraphicsUnit.Point, Conversions.ToByte(222));
+            Label1.Font = new global::System.Drawing.Font("Tahoma", 20.25f, global::System.Drawing.FontStyle.Regular, global::System.Drawing.GraphicsUnit.Point, (byte)222);
             Label1.ForeColor = global::System.Drawing.Color.FromArgb(192, 0, 0);
             Label1.Location = new global::System.Drawing.Point(52, 18);
             Label1.Name = "Label1";
@@ -91,7 +91,7 @@ namespace exam6_02
             // 
             // BtnProcess
             // 
-            BtnProcess.Font = new global::System.Drawing.Font("Microsoft Sans Serif", 11.25f, global::System.Drawing.FontStyle.Regular, global::System.Drawing.GraphicsUnit.Point, Conversions.ToByte(222));
+            BtnProcess.Font = new global::System.Drawing.Font("Microsoft Sans Serif", 11.25f, global::System.Drawing.FontStyle.Regular, global::System.Drawing.GraphicsUnit.Point, (byte)222);
             BtnProcess.Location = new global::System.Drawing.Point(139, 83);
             BtnProcess.Name = "BtnProcess";
             BtnProcess.Size = new global::System.Drawing.Size(109, 49);
@@ -101,7 +101,7 @@ namespace exam6_02
             // 
             // BtnExit
             // 
-            BtnExit.Font = new global::System.Drawing.Font("Microsoft Sans Serif", 11.25f, global::System.Drawing.FontStyle.Regular, global::System.Drawing.GraphicsUnit.Point, Conversions.ToByte(222));
+            BtnExit.Font = new global::System.Drawing.Font("Microsoft Sans Serif", 11.25f, global::System.Drawing.FontStyle.Regular, global::System.Drawing.GraphicsUnit.Point, (byte)222);
             BtnExit.Location = new global::System.Drawing.Point(139, 152);
             BtnExit.Name = "BtnExit";
             BtnExit.Size = new global::System.Drawing.Size(109, 49);

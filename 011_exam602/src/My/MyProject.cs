@@ -6,7 +6,6 @@ namespace exam6_02.My {
     using System.ComponentModel.Design;
     using System.Collections;
     using System.Diagnostics;
-    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
     using System.Windows.Forms;
     
@@ -78,7 +77,7 @@ namespace exam6_02.My {
 
             [EditorBrowsable(EditorBrowsableState.Never)]
             public override bool Equals(object o) {
-                return base.Equals(RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
 
             [EditorBrowsable(EditorBrowsableState.Never)]
@@ -119,9 +118,8 @@ namespace exam6_02.My {
                         return new T();
                     }
                     catch (System.Reflection.TargetInvocationException ex) when (ex.InnerException != null) {
-                        string BuildupError;
-                        BuildupError = Utils.GetResourceString("WinForms_SeeInnerException", ex.InnerException.Message);
-                        throw new System.InvalidOperationException(BuildupError, ex.InnerException);
+                        string resourceString = Utils.GetResourceString("WinForms_SeeInnerException", ex.InnerException.Message);
+                        throw new System.InvalidOperationException(resourceString, ex.InnerException);
                     }
                     finally {
                         // Removal happens in finally so that a constructor that throws does not
@@ -171,7 +169,7 @@ namespace exam6_02.My {
             [EditorBrowsable(EditorBrowsableState.Never)]
             [System.Diagnostics.DebuggerHidden()]
             public override bool Equals(object o) {
-                return base.Equals(RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
 
             [EditorBrowsable(EditorBrowsableState.Never)]
@@ -265,21 +263,11 @@ namespace exam6_02.My {
                  // test inside the lock stops two threads from both attaching the shutdown
                  // handler.
                  if ((addedHandler == false)) {
-                    object obj = addedHandlerLockObject;
-                    global::Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(obj);
-                    bool gotLock = false;
-                    try {
-                        // The ref flag records whether the lock was actually taken, so the finally
-                        // block exits the monitor only when it is held.
-                        global::System.Threading.Monitor.Enter(obj, ref gotLock);
-
+                    lock (addedHandlerLockObject) {
                         if ((addedHandler == false)) {
                             MyProject.Application.Shutdown += new global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(MySettings.AutoSaveSettings);
                             addedHandler = true;
                         }
-                    }
-                    finally {
-                        if (gotLock) global::System.Threading.Monitor.Exit(obj);
                     }
                 }
                 return defaultInstance;
