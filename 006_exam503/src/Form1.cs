@@ -78,7 +78,7 @@ namespace exam5_03
             //Label1
             //
             this.Label1.AutoSize = true;
-            this.Label1.Font = new System.Drawing.Font("Tahoma", 20.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.Label1.Font = new System.Drawing.Font("Tahoma", 20.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.Label1.Location = new System.Drawing.Point(125, 18);
             this.Label1.Name = "Label1";
             this.Label1.Size = new System.Drawing.Size(447, 33);
@@ -88,7 +88,7 @@ namespace exam5_03
             //Label2
             //
             this.Label2.AutoSize = true;
-            this.Label2.Font = new System.Drawing.Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.Label2.Font = new System.Drawing.Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.Label2.Location = new System.Drawing.Point(44, 123);
             this.Label2.Name = "Label2";
             this.Label2.Size = new System.Drawing.Size(126, 19);
@@ -98,7 +98,7 @@ namespace exam5_03
             //Label3
             //
             this.Label3.AutoSize = true;
-            this.Label3.Font = new System.Drawing.Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.Label3.Font = new System.Drawing.Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.Label3.Location = new System.Drawing.Point(30, 162);
             this.Label3.Name = "Label3";
             this.Label3.Size = new System.Drawing.Size(140, 19);
@@ -107,7 +107,7 @@ namespace exam5_03
             //
             //TextBox_Weight
             //
-            this.TextBox_Weight.Font = new System.Drawing.Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.TextBox_Weight.Font = new System.Drawing.Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.TextBox_Weight.Location = new System.Drawing.Point(179, 123);
             this.TextBox_Weight.Name = "TextBox_Weight";
             this.TextBox_Weight.Size = new System.Drawing.Size(60, 26);
@@ -115,7 +115,7 @@ namespace exam5_03
             //
             //TextBox_Tall
             //
-            this.TextBox_Tall.Font = new System.Drawing.Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.TextBox_Tall.Font = new System.Drawing.Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.TextBox_Tall.Location = new System.Drawing.Point(179, 162);
             this.TextBox_Tall.Name = "TextBox_Tall";
             this.TextBox_Tall.Size = new System.Drawing.Size(60, 26);
@@ -123,7 +123,7 @@ namespace exam5_03
             //
             //BtnProcess
             //
-            this.BtnProcess.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.BtnProcess.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.BtnProcess.Location = new System.Drawing.Point(104, 220);
             this.BtnProcess.Name = "BtnProcess";
             this.BtnProcess.Size = new System.Drawing.Size(81, 38);
@@ -134,7 +134,7 @@ namespace exam5_03
             //BtnNew
             //
             this.BtnNew.Enabled = false;
-            this.BtnNew.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.BtnNew.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.BtnNew.Location = new System.Drawing.Point(201, 220);
             this.BtnNew.Name = "BtnNew";
             this.BtnNew.Size = new System.Drawing.Size(81, 38);
@@ -144,7 +144,7 @@ namespace exam5_03
             //
             //BtnExit
             //
-            this.BtnExit.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.BtnExit.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.BtnExit.Location = new System.Drawing.Point(201, 279);
             this.BtnExit.Name = "BtnExit";
             this.BtnExit.Size = new System.Drawing.Size(81, 38);
@@ -155,7 +155,7 @@ namespace exam5_03
             //TextBox_BMI
             //
             this.TextBox_BMI.BackColor = System.Drawing.Color.Black;
-            this.TextBox_BMI.Font = new System.Drawing.Font("Tahoma", 20.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.TextBox_BMI.Font = new System.Drawing.Font("Tahoma", 20.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.TextBox_BMI.ForeColor = System.Drawing.Color.White;
             this.TextBox_BMI.Location = new System.Drawing.Point(413, 354);
             this.TextBox_BMI.Name = "TextBox_BMI";
@@ -168,7 +168,7 @@ namespace exam5_03
             //
             this.TextBox_Desc.BackColor = System.Drawing.Color.Yellow;
             this.TextBox_Desc.BorderStyle = BorderStyle.None;
-            this.TextBox_Desc.Font = new System.Drawing.Font("Tahoma", 20.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.TextBox_Desc.Font = new System.Drawing.Font("Tahoma", 20.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.TextBox_Desc.ForeColor = System.Drawing.Color.Black;
             this.TextBox_Desc.Location = new System.Drawing.Point(413, 401);
             this.TextBox_Desc.Name = "TextBox_Desc";
@@ -180,7 +180,7 @@ namespace exam5_03
             //
             //Picture
             //
-            this.Picture.Image = (Image)My.Resources.Resources.BMI;
+            this.Picture.Image = My.Resources.Resources.BMI;
             this.Picture.Location = new System.Drawing.Point(391, 79);
             this.Picture.Name = "Picture";
             this.Picture.Size = new System.Drawing.Size(268, 247);
@@ -190,7 +190,7 @@ namespace exam5_03
             //
             //TextBox_Name
             //
-            this.TextBox_Name.Font = new System.Drawing.Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.TextBox_Name.Font = new System.Drawing.Font("Tahoma", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.TextBox_Name.Location = new System.Drawing.Point(179, 81);
             this.TextBox_Name.Name = "TextBox_Name";
             this.TextBox_Name.Size = new System.Drawing.Size(175, 26);
@@ -199,7 +199,7 @@ namespace exam5_03
             //Label4
             //
             this.Label4.AutoSize = true;
-            this.Label4.Font = new System.Drawing.Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.Label4.Font = new System.Drawing.Font("Tahoma", 12f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.Label4.Location = new System.Drawing.Point(44, 83);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(92, 19);
@@ -209,7 +209,7 @@ namespace exam5_03
             //BtnReport
             //
             this.BtnReport.Enabled = false;
-            this.BtnReport.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("222"));
+            this.BtnReport.Font = new System.Drawing.Font("Microsoft Sans Serif", 11.25f, FontStyle.Regular, GraphicsUnit.Point, (byte)222);
             this.BtnReport.Location = new System.Drawing.Point(104, 279);
             this.BtnReport.Name = "BtnReport";
             this.BtnReport.Size = new System.Drawing.Size(81, 38);
@@ -537,88 +537,82 @@ namespace exam5_03
             // Height arrives in centimetres and is divided by 100 to get metres before squaring,
             // e.g. 70 kg at 175 cm gives 70 / 1.75² ≈ 22.86.
             mBMI = (float)(mWeight / Math.Pow(mTall / 100, 2));
+            // The bands are checked from the top down, and each lower bound is inclusive, so a
+            // value exactly on a boundary such as 23.5 falls into the higher category.
+            if (mBMI >= 40f)
             {
-                var withBlock = this;
-                // The bands are checked from the top down, and each lower bound is inclusive, so a
-                // value exactly on a boundary such as 23.5 falls into the higher category.
-                if (mBMI >= 40f)
-                {
-                    mTxt = "โรคอ้วนขั้นสูงสุด";
-                    mPic = "Fat06.jpg";
-                }
-                else if ((mBMI >= 35f) && (mBMI < 40f))
-                {
-                    mTxt = "โรคอ้วนขั้น 2";
-                    mPic = "Fat05.jpg";
-                }
-                else if ((mBMI >= 28.5f) && (mBMI < 35f))
-                {
-                    mTxt = "โรคอ้วนขั้น 1";
-                    mPic = "Fat04.jpg";
-                }
-                else if ((mBMI >= 23.5f) && (mBMI < 28.5f))
-                {
-                    mTxt = "น้ำหนักเกิน/อวบ";
-                    mPic = "Fat03.jpg";
-                }
-                else if ((mBMI >= 18.5f) && (mBMI < 23.5f))
-                {
-                    mTxt = "น้ำหนักปกติ";
-                    mPic = "Fat02.jpg";
-                }
-                else if (mBMI < 18.5f)
-                {
-                    mTxt = "ต่ำกว่าเกณฑ์/ผอม";
-                    mPic = "Fat01.jpg";
-                }
-                else
-                {
-                    // Only a NaN BMI could reach this branch, since every real or infinite value
-                    // matches one of the comparisons above, and the check on the input rules it out.
-                    mTxt = "Error!";
-                }
-                // After a result is shown, Process is disabled and only New can re-enable it, so
-                // the user must reset the form before computing again.
-                withBlock.TextBox_BMI.Visible = true;
-                withBlock.TextBox_Desc.Visible = true;
-                withBlock.BtnProcess.Enabled = false;
-                withBlock.BtnNew.Enabled = true;
-                withBlock.BtnReport.Enabled = true;
-
-                // Conversions.ToString prints the full float without rounding, so the box may show
-                // several decimal places.
-                withBlock.TextBox_BMI.Text = "BMI = " + Conversions.ToString(mBMI);
-                withBlock.TextBox_Desc.Text = mTxt;
-                // The picture is read from disk by file name at run time rather than from
-                // resources.
-                withBlock.Picture.Image = Image.FromFile("C:/vb_project/" + mPic);
+                mTxt = "โรคอ้วนขั้นสูงสุด";
+                mPic = "Fat06.jpg";
             }
+            else if ((mBMI >= 35f) && (mBMI < 40f))
+            {
+                mTxt = "โรคอ้วนขั้น 2";
+                mPic = "Fat05.jpg";
+            }
+            else if ((mBMI >= 28.5f) && (mBMI < 35f))
+            {
+                mTxt = "โรคอ้วนขั้น 1";
+                mPic = "Fat04.jpg";
+            }
+            else if ((mBMI >= 23.5f) && (mBMI < 28.5f))
+            {
+                mTxt = "น้ำหนักเกิน/อวบ";
+                mPic = "Fat03.jpg";
+            }
+            else if ((mBMI >= 18.5f) && (mBMI < 23.5f))
+            {
+                mTxt = "น้ำหนักปกติ";
+                mPic = "Fat02.jpg";
+            }
+            else if (mBMI < 18.5f)
+            {
+                mTxt = "ต่ำกว่าเกณฑ์/ผอม";
+                mPic = "Fat01.jpg";
+            }
+            else
+            {
+                // Only a NaN BMI could reach this branch, since every real or infinite value
+                // matches one of the comparisons above, and the check on the input rules it out.
+                mTxt = "Error!";
+            }
+            // After a result is shown, Process is disabled and only New can re-enable it, so
+            // the user must reset the form before computing again.
+            TextBox_BMI.Visible = true;
+            TextBox_Desc.Visible = true;
+            BtnProcess.Enabled = false;
+            BtnNew.Enabled = true;
+            BtnReport.Enabled = true;
+
+            // Conversions.ToString prints the full float without rounding, so the box may show
+            // several decimal places.
+            TextBox_BMI.Text = "BMI = " + Conversions.ToString(mBMI);
+            TextBox_Desc.Text = mTxt;
+            // The picture is read from disk by file name at run time rather than from
+            // resources.
+            Picture.Image = Image.FromFile("C:/vb_project/" + mPic);
 
         }
 
         private void BtnNew_Click(System.Object sender, System.EventArgs e)
         {
-            {
-                var withBlock = this;
-                withBlock.BtnNew.Enabled = false;
-                withBlock.BtnProcess.Enabled = true;
-                withBlock.BtnReport.Enabled = false;
-                withBlock.TextBox_BMI.Text = "";
-                withBlock.TextBox_Desc.Text = "";
-                withBlock.TextBox_Name.Text = "";
-                withBlock.TextBox_BMI.Visible = false;
-                withBlock.TextBox_Desc.Visible = false;
-                withBlock.TextBox_Weight.Clear();
-                withBlock.TextBox_Tall.Clear();
-                withBlock.TextBox_Name.Focus();
-                // New restores the starting picture from disk, while the designer set the same
-                // starting picture from the embedded resource.
-                withBlock.Picture.Image = Image.FromFile("C:/vb_project/BMI.jpg");
-                // mTxt is cleared here because Report reads it. Report stays disabled until the
-                // next Process, so the cleared value is never shown.
-                mPic = "";
-                mTxt = "";
-            }
+            BtnNew.Enabled = false;
+            BtnProcess.Enabled = true;
+            BtnReport.Enabled = false;
+            TextBox_BMI.Text = "";
+            TextBox_Desc.Text = "";
+            TextBox_Name.Text = "";
+            TextBox_BMI.Visible = false;
+            TextBox_Desc.Visible = false;
+            TextBox_Weight.Clear();
+            TextBox_Tall.Clear();
+            TextBox_Name.Focus();
+            // New restores the starting picture from disk, while the designer set the same
+            // starting picture from the embedded resource.
+            Picture.Image = Image.FromFile("C:/vb_project/BMI.jpg");
+            // mTxt is cleared here because Report reads it. Report stays disabled until the
+            // next Process, so the cleared value is never shown.
+            mPic = "";
+            mTxt = "";
         }
 
         /// <summary>
