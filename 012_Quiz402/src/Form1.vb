@@ -15,10 +15,9 @@ Public Class Form1
         ' แผน #1
         mDowns = (mPrice * 0.25)
         mLoan = mPrice - mDowns
-        ' Flat interest is loan × yearly rate × years, so the 4 must equal MONTH1 / 12. A price of
-        ' 100,000 gives a loan of 75,000, interest of 4,500, a total of 79,500 and 1,656.25 a
-        ' month.
-        mInt = mLoan * (0.015) * (4)
+        ' Flat interest is loan × yearly rate × years. A price of 100,000 gives a loan of 75,000,
+        ' interest of 4,500, a total of 79,500 and 1,656.25 a month.
+        mInt = mLoan * (0.015) * (MONTH1 / 12)
         mTotal = mLoan + mInt
         mNet = mTotal / (MONTH1)
         Down1.Text = Format(mDowns, "#,##0.00")
@@ -29,8 +28,7 @@ Public Class Form1
         ' แผน #2
         mDowns = 0
         mLoan = mPrice - mDowns
-        ' The 6 is MONTH2 / 12 years.
-        mInt = mLoan * (0.0325) * (6)
+        mInt = mLoan * (0.0325) * (MONTH2 / 12)
         mTotal = mLoan + mInt
         mNet = mTotal / (MONTH2)
         Down2.Text = Format(mDowns, "#,##0.00")
