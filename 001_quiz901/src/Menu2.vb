@@ -120,14 +120,14 @@ Public Class Menu2
     End Sub
     Public Sub TextEnabled()
         TextAcc_no.Enabled = False
-        TextAmount.Enabled() = True
-        TextDate.Enabled() = True
-        TextTime.Enabled() = True
+        TextAmount.Enabled = True
+        TextDate.Enabled = True
+        TextTime.Enabled = True
 
     End Sub
     Public Sub TextDefalt()
         TextAcc_no.Enabled = True
-        TextName.Enabled() = False
+        TextName.Enabled = False
         TextAmount.Enabled = False
         TextDate.Enabled = False
         TextTime.Enabled = False

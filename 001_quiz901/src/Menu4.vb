@@ -16,10 +16,10 @@ Public Class Menu4
     Dim tAmount As Double
 
     Private Sub TextAcc_no_LostFocus(sender As Object, e As EventArgs) Handles TextAcc_no.LostFocus
-        Dim mString As String = Me.TextAcc_no.Text
+        Dim strAcc_no As String = Me.TextAcc_no.Text
         ' A partly filled mask gives fewer than five characters, so incomplete numbers are
         ' rejected before any file is opened.
-        If (mString.Length <> 5) Then
+        If (strAcc_no.Length <> 5) Then
             MessageBox.Show("เลขที่บัญชีต้องเป็นตัวเลข 5 หลัก")
             Exit Sub
         End If
@@ -94,7 +94,6 @@ Public Class Menu4
     Private Sub cmdReturn_Click(sender As Object, e As EventArgs) Handles cmdReturn.Click
         Me.TextAcc_no.Clear()
         Me.TextName.Clear()
-        Me.TextBalance.Clear()
         Me.TextBalance.Clear()
         Me.TextListing.Clear()
         Me.TextAcc_no.Enabled = True
