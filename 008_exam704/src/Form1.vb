@@ -5,35 +5,35 @@ Public Class Form1
         Dim intAbs As Integer = Math.Abs(-1)
         txtAbs.Text = intAbs
 
-        Dim intCos As Double = Math.Cos(0)
-        txtCos.Text = intCos
+        Dim dblCos As Double = Math.Cos(0)
+        txtCos.Text = dblCos
 
-        Dim intSin As Double = Math.Sin(1)
-        txtSin.Text = intSin
+        Dim dblSin As Double = Math.Sin(1)
+        txtSin.Text = dblSin
 
-        Dim intPow As Double = Math.Pow(2, 5)
-        txtPow.Text = intPow
+        Dim dblPow As Double = Math.Pow(2, 5)
+        txtPow.Text = dblPow
 
         ' Natural logarithm, about 2.302585.
-        Dim intLog As Double = Math.Log(10)
-        txtLog.Text = intLog
+        Dim dblLog As Double = Math.Log(10)
+        txtLog.Text = dblLog
 
         ' Round uses banker's rounding by default, so 3.5 gives 4, but 2.5 would give 2.
-        Dim intRound As Double = Math.Round(3.5)
-        txtRound.Text = intRound
+        Dim dblRound As Double = Math.Round(3.5)
+        txtRound.Text = dblRound
 
-        Dim intSqrt As Double = Math.Sqrt(2)
-        txtSqrt.Text = intSqrt
+        Dim dblSqrt As Double = Math.Sqrt(2)
+        txtSqrt.Text = dblSqrt
 
-        Dim intFloor As Double = Math.Floor(1.7)
-        txtFloor.Text = intFloor
+        Dim dblFloor As Double = Math.Floor(1.7)
+        txtFloor.Text = dblFloor
 
-        Dim intCeiling As Double = Math.Ceiling(1.2)
-        txtCeiling.Text = intCeiling
+        Dim dblCeiling As Double = Math.Ceiling(1.2)
+        txtCeiling.Text = dblCeiling
 
         ' The quotient rounds to the nearest integer: 15 / 7 ≈ 2.14 → 2, so 15 - 14 = 1.
-        Dim intRemainder As Double = Math.IEEERemainder(15, 7)
-        txtRemainder.Text = intRemainder
+        Dim dblRemainder As Double = Math.IEEERemainder(15, 7)
+        txtRemainder.Text = dblRemainder
 
     End Sub
 
