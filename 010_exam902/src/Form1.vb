@@ -217,7 +217,6 @@ Public Class Form1
         txtName.Enabled = True
         txtClassNo.Enabled = True
         txtEmail.Enabled = True
-        txtEmail.Enabled = True
         txtGPA.Enabled = True
         BtnAdd.Enabled = False
 
